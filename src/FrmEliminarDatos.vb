@@ -268,5 +268,20 @@ Public Class FrmEliminarDatos
 
     End Sub
 
+    ''' <summary>
+    ''' Si los datos de prueba siguen en la BD, borra las facturas de ejemplo con sus líneas y marca
+    ''' configuracion.Eliminar_datos. Los datos de la empresa y su configuración se quedan.
+    ''' </summary>
+    Private Sub EliminarDatos_datosprueba()
+        Dim marcado As New OleDbCommand("SELECT COUNT(*) FROM configuracion WHERE Eliminar_datos = ?", BDCreaPR)
+        marcado.Parameters.AddWithValue("Eliminar_datos", True)
+        If marcado.ExecuteScalar() > 0 Then Return
+
+        Call New OleDbCommand("DELETE FROM LineasFactura", BDCreaPR).ExecuteNonQuery()
+        Call New OleDbCommand("DELETE FROM Facturas", BDCreaPR).ExecuteNonQuery()
+        Dim cmd As New OleDbCommand("UPDATE configuracion SET Eliminar_datos = ?", BDCreaPR)
+        cmd.Parameters.AddWithValue("Eliminar_datos", True)
+        cmd.ExecuteNonQuery()
+    End Sub
 
 End Class

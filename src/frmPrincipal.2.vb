@@ -107,15 +107,17 @@ Partial Public Class frmPrincipal
 
     Public Sub PantallaInicial()
 
-        mostrarEliminarDatos()
         c0a1b9b614f04b48f7213fdcc9c12aa85 = c15b4880dfa85a9a37665ac210beea30f
 
+        cambiarCheck = True
         cargardatoscliente()
+        cambiarCheck = False
 
         bt_cancelar.Visible = False
         bt_aceptar.Visible = False
         bt_salir.Visible = True
         bt_eliminardatosprueba.Visible = True
+        mostrarEliminarDatos()
 
 
         ' Keeps the bottom separator 20 px above the bottom of the primary screen's working area,
@@ -172,7 +174,7 @@ Partial Public Class frmPrincipal
     Private Sub bt_salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_salir.Click
 
         ' Resets the shared single-instance reference before the screen closes.
-        c4c920c32a0a4236fcca610ec869a74c3 = Nothing
+        _Instance = Nothing
         Me.Close()
     End Sub
 

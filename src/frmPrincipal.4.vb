@@ -66,8 +66,8 @@ Partial Public Class frmPrincipal
             End If
         End If
 
-        ' A5 is stored as "A4H". When no box is checked, Tamaño keeps its initial "A4".
-        If Check_A4.Checked = True Then Tamaño = "A4" Else If Check_A5.Checked = True Then Tamaño = "A4H" Else If Check_10.Checked = True Then Tamaño = "TICKET"
+        ' The codes are the ones cargardatoscliente reads. When no box is checked, Tamaño keeps its initial "A4".
+        If Check_A4.Checked = True Then Tamaño = "A4" Else If Check_A5.Checked = True Then Tamaño = "A5" Else If Check_10.Checked = True Then Tamaño = "TK1"
 
         'COMPRUEBA QUE NO ALMACENA ALGUN DATO VACIO.
         Me.txt_nombre.Text = IIf(IsDBNull(Me.txt_nombre.Text), "", Me.txt_nombre.Text)
@@ -97,13 +97,16 @@ Partial Public Class frmPrincipal
         Consulta = Consulta & "Logo='" & Replace(RutaFoto, "'", "''") & "' ,"
         ' The Boolean is concatenated as the text "True" or "False".
         Consulta = Consulta & "Fact_completa='" & fact_completa & "' "
-        Call Update_BD_Local("DatosEmpresaFacturacion", Consulta, "")
+        Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("DatosEmpresaFacturacion", Consulta, "")
+        Dim cmdTamaño As New OleDbCommand("UPDATE EmpresaImpresion SET ESPR_PATH_IMG = ?", c16ddb025bab8dd7bed06e7bc6ff5b905)
+        cmdTamaño.Parameters.AddWithValue("ESPR_PATH_IMG", Tamaño)
+        cmdTamaño.ExecuteNonQuery()
 
         'COMPRUEBA QUE EL ULTIMO NUM. DE FACTURA ACTUAL ES MAYOR O IGUAL AL QUE SE VA A GRABAR SINO ACTUALIZA LOS DATOS DE FACTURACION.
         If CLng(txtNumFacInicial.Text) > UltimoNumFactura() Then
             ConsultaFac = "UPDATE FacturaVenta Set "
             ConsultaFac = ConsultaFac & "factura='" & txtNumFacInicial.Text & "' "
-            Call Update_BD_Local("FacturaVenta", ConsultaFac, "")
+            Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("FacturaVenta", ConsultaFac, "")
         Else
             MsgBox("No puede actualizar la factura porque el numero de factura inicial es menor que el último número de factura creado" & vbNewLine &
                    "Introduzca un numero de factura mayor para la siguiente factura.", MsgBoxStyle.Information, "Información")
@@ -113,9 +116,9 @@ Partial Public Class frmPrincipal
         If chkDobleNumeracion.Checked Then
             'COMPRUEBA QUE EL ULTIMO NUM. DE BOLETA ACTUAL ES MAYOR O IGUAL AL QUE SE VA A GRABAR SINO ACTUALIZA LOS DATOS DE FACTURACION.
             If CLng(txtBoletaInicial.Text) > UltimoNumBoleta() Then
-                ConsultaFac = "UPDATE FacturaVenta Set "
+                ConsultaFac = "UPDATE BoletaVenta Set "
                 ConsultaFac = ConsultaFac & "factura='" & txtBoletaInicial.Text & "' "
-                Call Update_BD_Local("FacturaVenta", ConsultaFac, "")
+                Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("BoletaVenta", ConsultaFac, "")
             Else
                 MsgBox("No puede actualizar la boleta porque el numero de boleta inicial es menor que el último número de boleta creado" & vbNewLine &
                        "Introduzca un numero de boleta mayor para la siguiente facura rápida.", MsgBoxStyle.Information, "Información")
@@ -124,47 +127,40 @@ Partial Public Class frmPrincipal
 
 
         If chkDobleNumeracion.Checked Then
-            GrabacionBD("True")
-            GrabacionBD("True")
+            GrabacionBD("Doble Numeracion,   SI,   1")
         Else
-            GrabacionBD("True")
+            GrabacionBD("Doble Numeracion,   NO,   0")
         End If
 
         'GRABAMOS PARAMETROS TICKETBAI
         If chkTicketBai.Checked Then
-            GrabacionBD("True")
-            GrabacionBD("True")
             ' Inside this branch the IIf always yields SI. The trailing 1 or 0 follows the
             ' checkbox state.
             GrabacionBD("AutoFirma TicketBai,   " & IIf(chkTicketBai.Checked = True, "SI", "NO") & ",   " & 1)
             MsgBox("Recuerde que para que el envio del TicketBai sea efectivo, debe de tener bien configurado su entorno, instalado y configurado  AutoFirma. Consulte el manual del programa e instalacion de TicketBai", MsgBoxStyle.Information, "Parametros TicketBai")
-            ' An incident is logged only when the saved state differs from parametroTBAI. Code
+            ' An incident is logged only when the saved state differs from the loaded one. Code
             ' 70 is used when the option is on and 71 when it is off.
-            If parametroTBAI <> chkTicketBai.Checked Then
+            If TIMBRECONTADORREST <> chkTicketBai.Checked Then
                 GenerarIncidencia("Parametros TicketBai ", "", "", "", 70, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         Else
-            GrabacionBD("True")
             GrabacionBD("AutoFirma TicketBai,   " & IIf(chkTicketBai.Checked = True, "SI", "NO") & ",   " & 0)
-            If parametroTBAI <> chkTicketBai.Checked Then
+            If TIMBRECONTADORREST <> chkTicketBai.Checked Then
                 GenerarIncidencia("Parametros TicketBai ", "", "", "", 71, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         End If
 
         'GRABAMOS PARAMETROS VERIFACTU
         If chkVeriFactu.Checked Then
-            GrabacionBD("True")
-            GrabacionBD("True")
             GrabacionBD("AutoFirma VeriFactu,   " & IIf(chkVeriFactu.Checked = True, "SI", "NO") & ",   " & 1)
             MsgBox("Recuerde que para que el envio del VeriFactu sea efectivo, debe de tener bien configurado su entorno, instalado y configurado  AutoFirma. Consulte el manual del programa e instalacion de VeriFactu", MsgBoxStyle.Information, "Parametros VeriFactu")
             ' This uses the same rule as TicketBai, with code 120 when on and 121 when off.
-            If parametroVeriFact <> chkVeriFactu.Checked Then
+            If VERIFACTU <> chkVeriFactu.Checked Then
                 GenerarIncidencia("Parametros Veri Factu ", "", "", "", 120, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         Else
-            GrabacionBD("True")
             GrabacionBD("AutoFirma VeriFactu,   " & IIf(chkVeriFactu.Checked = True, "SI", "NO") & ",   " & 0)
-            If parametroVeriFact <> chkVeriFactu.Checked Then
+            If VERIFACTU <> chkVeriFactu.Checked Then
                 GenerarIncidencia("Parametros Veri Factu ", "", "", "", 121, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         End If
@@ -172,8 +168,6 @@ Partial Public Class frmPrincipal
 
         ' The corrective-invoice setting is saved only while its checkbox is visible.
         If chkFacturasRect.Visible = True Then
-            GrabacionBD("Facturas Rectificativas Incidencia")
-
             GrabacionBD("Generar Facturas Rectificativas,   " & IIf(chkFacturasRect.Checked = True, "SI", "NO") & ",   " & 0)
             If chkFacturasRect.Checked = True Then
                 MsgBox("Recuerde que para que el alerta del Envio Automático de Facturas Rectificativas sea efectivo, debe de tener bien configurado su cuenta de correo mediante el Configurador de Correo", MsgBoxStyle.Information, "Parametros Facturas Rectificativas")
@@ -185,6 +179,24 @@ Partial Public Class frmPrincipal
         bt_aceptar.Visible = "false"
         bt_cancelar.Visible = "false"
         bt_salir.Visible = "true"
+        bt_eliminardatosprueba.Visible = "true"
+        mostrarEliminarDatos()
+    End Sub
+
+    ''' <summary>
+    ''' Graba el texto "Parametro, Valor, Activo" en la tabla Parametros, donde lo leen las
+    ''' consultas de cargardatoscliente.
+    ''' </summary>
+    Private Sub GrabacionBD(ByVal registro As String)
+        Dim campos As String() = Split(registro, ",")
+        Dim cmd As New OleDbCommand("DELETE FROM Parametros WHERE Parametro = ?", c16ddb025bab8dd7bed06e7bc6ff5b905)
+        cmd.Parameters.AddWithValue("Parametro", Trim(campos(0)))
+        cmd.ExecuteNonQuery()
+        cmd = New OleDbCommand("INSERT INTO Parametros (Parametro, Valor, Activo) VALUES (?, ?, ?)", c16ddb025bab8dd7bed06e7bc6ff5b905)
+        cmd.Parameters.AddWithValue("Parametro", Trim(campos(0)))
+        cmd.Parameters.AddWithValue("Valor", Trim(campos(1)))
+        cmd.Parameters.AddWithValue("Activo", CInt(Trim(campos(2))))
+        cmd.ExecuteNonQuery()
     End Sub
 
     ''' <summary>
@@ -312,7 +324,7 @@ Partial Public Class frmPrincipal
     Private Sub bt_eliminardatosprueba_Click(sender As Object, e As EventArgs) Handles bt_eliminardatosprueba.Click
         ' The dialog receives the current connection and company values and is shown modally,
         ' so this form waits until it closes.
-        Dim frmEliminar As New FrmEliminarDatos(motor, SocketB, auth_token_produccion, BD_Empresa)
+        Dim frmEliminar As New FrmEliminarDatos(c16ddb025bab8dd7bed06e7bc6ff5b905, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, c1f0f05b2cad43004687908cb6a642499)
         Dim result As DialogResult = frmEliminar.ShowDialog()
 
     End Sub

@@ -6,7 +6,6 @@ Partial Public Class frmPrincipal
     ''' This is the target of the on-screen keyboard, set whenever one of the data boxes gets focus.
     ''' </summary>
     Dim txtDatos As TextBox
-    Dim color As UtilidadesNet.ColorearNet
     ''' <summary>
     ''' This shared reference to the open form is cleared in FormClosing.
     ''' </summary>
@@ -18,67 +17,67 @@ Partial Public Class frmPrincipal
         ' The focus colour is set after colorcajatexto so it is the last colour applied to this
         ' box.
         colorcajatexto()
-        txt_nombre.BackColor = color.ObtenerColor_Foco
+        txt_nombre.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_nif_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nif.Click, txt_nif.Enter
         txt_nif.Focus()
         colorcajatexto()
-        txt_nif.BackColor = color.ObtenerColor_Foco
+        txt_nif.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_direccion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_direccion.Click, txt_direccion.Enter
         txt_direccion.Focus()
         colorcajatexto()
-        txt_direccion.BackColor = color.ObtenerColor_Foco
+        txt_direccion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_poblacion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_poblacion.Click, txt_poblacion.Enter
         txt_poblacion.Focus()
         colorcajatexto()
-        txt_poblacion.BackColor = color.ObtenerColor_Foco
+        txt_poblacion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_provincia_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_provincia.Click, txt_provincia.Enter
         txt_provincia.Focus()
         colorcajatexto()
-        txt_provincia.BackColor = color.ObtenerColor_Foco
+        txt_provincia.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_pais_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_pais.Click, txt_pais.Enter
         txt_pais.Focus()
         colorcajatexto()
-        txt_pais.BackColor = color.ObtenerColor_Foco
+        txt_pais.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_cp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_cp.Click, txt_cp.Enter
         txt_cp.Focus()
         colorcajatexto()
-        txt_cp.BackColor = color.ObtenerColor_Foco
+        txt_cp.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_telefono_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_telefono.Click, txt_telefono.Enter
         txt_telefono.Focus()
         colorcajatexto()
-        txt_telefono.BackColor = color.ObtenerColor_Foco
+        txt_telefono.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_mail_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_mail.Click, txt_mail.Enter
         txt_mail.Focus()
         colorcajatexto()
-        txt_mail.BackColor = color.ObtenerColor_Foco
+        txt_mail.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_web_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_web.Click, txt_web.Enter
         txt_web.Focus()
         colorcajatexto()
-        txt_web.BackColor = color.ObtenerColor_Foco
+        txt_web.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
     Private Sub txtNumFacInicial_Click(sender As Object, e As EventArgs) Handles txtNumFacInicial.Click, txtNumFacInicial.Enter
         txtNumFacInicial.Focus()
         colorcajatexto()
-        txtNumFacInicial.BackColor = color.ObtenerColor_Foco
+        txtNumFacInicial.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
     End Sub
 
 #Region "saltos de texto"
@@ -93,7 +92,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_direccion.Focus()
             colorcajatexto()
-            txt_direccion.BackColor = color.ObtenerColor_Foco
+            txt_direccion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -105,7 +104,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_poblacion.Focus()
             colorcajatexto()
-            txt_poblacion.BackColor = color.ObtenerColor_Foco
+            txt_poblacion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -117,7 +116,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_provincia.Focus()
             colorcajatexto()
-            txt_provincia.BackColor = color.ObtenerColor_Foco
+            txt_provincia.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -130,7 +129,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_pais.Focus()
             colorcajatexto()
-            txt_pais.BackColor = color.ObtenerColor_Foco
+            txt_pais.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -142,7 +141,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_cp.Focus()
             colorcajatexto()
-            txt_cp.BackColor = color.ObtenerColor_Foco
+            txt_cp.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -154,7 +153,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_telefono.Focus()
             colorcajatexto()
-            txt_telefono.BackColor = color.ObtenerColor_Foco
+            txt_telefono.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -166,7 +165,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_mail.Focus()
             colorcajatexto()
-            txt_mail.BackColor = color.ObtenerColor_Foco
+            txt_mail.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -178,7 +177,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_web.Focus()
             colorcajatexto()
-            txt_web.BackColor = color.ObtenerColor_Foco
+            txt_web.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -190,7 +189,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txtNumFacInicial.Focus()
             colorcajatexto()
-            txtNumFacInicial.BackColor = color.ObtenerColor_Foco
+            txtNumFacInicial.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 
@@ -202,7 +201,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_nombre.Focus()
             colorcajatexto()
-            txt_nombre.BackColor = color.ObtenerColor_Foco
+            txt_nombre.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         End If
     End Sub
 #End Region
@@ -215,7 +214,7 @@ Partial Public Class frmPrincipal
     ''' has to build a new one.
     ''' </summary>
     Private Sub frmPrincipal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        instancia = Nothing
+        _Instance = Nothing
     End Sub
 
     ''' <summary>
@@ -239,14 +238,14 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' The logo removal is written straight away through bd and does not wait for Aceptar or
+    ''' The logo removal is written straight away through the screen's connection and does not wait for Aceptar or
     ''' Cancelar. The edit buttons are also left unchanged.
     ''' </summary>
     Private Sub btnQuitarLogo_Click(sender As Object, e As EventArgs) Handles btnQuitarLogo.Click
         pic_foto.Image = Nothing
         ' The Tag is cleared together with the image so the box no longer holds a logo reference.
         pic_foto.Tag = ""
-        Call bd.Update_BD_Local("parametrosConfiguracion", "idempresa", "", False, "", False, "", "", "", -1)
+        Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("DatosEmpresaFacturacion", "Logo=''", "", False, "", False, "", "", "", -1)
     End Sub
 
 #Region "teclados virtuales"
@@ -324,7 +323,7 @@ Partial Public Class frmPrincipal
         txtDatos = sender
         ' backcolor and SelectAll are reached through late binding on sender, so every control
         ' wired to this handler must be a TextBox.
-        sender.backcolor = color.ObtenerColor_Foco
+        sender.backcolor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
         ' Selecting all the text lets a physical key or an on-screen key replace the whole value.
         sender.SelectAll()
     End Sub
@@ -332,6 +331,6 @@ Partial Public Class frmPrincipal
     Private Sub QuitarColorcontenido(sender As Object, e As EventArgs) Handles txt_nombre.LostFocus, txt_mail.LostFocus, txt_nif.LostFocus, txt_cp.LostFocus, txt_poblacion.LostFocus, txtNumFacInicial.LostFocus, txt_pais.LostFocus, txt_provincia.LostFocus, txt_web.LostFocus, txt_telefono.LostFocus, txt_direccion.LostFocus, txtBoletaInicial.LostFocus
         ' This restores the normal colour when the box loses focus, undoing the focus colour set
         ' on entry.
-        sender.backcolor = color.ObtenercolorTextBox
+        sender.backcolor = cd2965f9587991264464a2c52eaa7cb7d.ObtenercolorTextBox
     End Sub
 End Class

@@ -146,7 +146,7 @@ Partial Public Class frmPrincipal
 			' The query text is a fixed prefix with the swatch number added to the end, so the
 			' third pass ends in 3.
 			idtabla = c2116125bdef47f9f4bdc5304693b00c1(12601) & i
-			datos = ConsultaDB.ConsultaBD_DataTableReader(idtabla)
+			datos = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(idtabla)
 			If datos.Read Then
 				If i = 1 Then
 					' A DBNull column is read as 0 rather than as a colour triple. The column each
@@ -256,7 +256,7 @@ Partial Public Class frmPrincipal
 		' The filter joins the two stored fields, so both must be set before any click saves a
 		' choice.
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		' The repaint comes after the save, so if the update throws, the labels keep showing the
 		' previous choice.
 		coloresfondo()
@@ -266,7 +266,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 3
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 2
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 4
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 5
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 6
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -306,7 +306,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 7
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -314,18 +314,18 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 8
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
 	''' <summary>
 	''' Follows the same steps as the other handlers, using the number 9.
 	''' </summary>
-	Private Sub Lb_color9_Click(sender As Object, e As EventArgs)
+	Private Sub Lb_color9_Click(sender As Object, e As EventArgs) Handles Lb_color9.Click, txt_color9.Click
 		numeroselecionado = 9
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		ConsultaDB.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 

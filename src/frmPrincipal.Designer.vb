@@ -422,7 +422,7 @@ Partial Class frmPrincipal
         Me.bt_0.Name = "bt_0"
         Me.bt_0.Size = New System.Drawing.Size(60, 60)
         Me.bt_0.TabIndex = 272
-        Me.bt_0.Tag = "1"
+        Me.bt_0.Tag = "0"
         Me.bt_0.UseVisualStyleBackColor = true
         '
         'Button33
@@ -445,7 +445,7 @@ Partial Class frmPrincipal
         Me.bt_ce.Name = "bt_ce"
         Me.bt_ce.Size = New System.Drawing.Size(60, 60)
         Me.bt_ce.TabIndex = 273
-        Me.bt_ce.Tag = "BorrarCaracter"
+        Me.bt_ce.Tag = "RETROCESO"
         Me.bt_ce.Text = "BorrarCaracter"
         Me.bt_ce.UseVisualStyleBackColor = true
         '
@@ -469,7 +469,7 @@ Partial Class frmPrincipal
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(132, 60)
         Me.Button13.TabIndex = 294
-        Me.Button13.Tag = "ESPACIO"
+        Me.Button13.Tag = "BARRA"
         Me.Button13.Text = "ESPACIO"
         Me.Button13.UseVisualStyleBackColor = true
         '
