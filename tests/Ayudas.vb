@@ -88,7 +88,8 @@ Public MustInherit Class PruebaPantalla
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If f.Modal AndAlso f.Visible AndAlso Not contestados.Contains(f) Then
                                            contestados.Add(f)
-                                           respuesta(f)
+                                           ' Se contesta fuera del Tick, para que el reloj siga en el diálogo que abra la respuesta.
+                                           f.BeginInvoke(respuesta, f)
                                        End If
                                    Next
                                End Sub

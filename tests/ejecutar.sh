@@ -7,7 +7,7 @@ dotnet build ejemplo/Ejemplo.vbproj -nologo -v q || exit 1
 dotnet build tests/DatosdelaEmpresa.Tests.vbproj -nologo -v q || exit 1
 cd tests/bin/Debug/net48
 salida=$(mktemp)
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe DatosdelaEmpresa.Tests.dll -noshadow 2>&1 | tee "$salida"
+MONO_IOMAP=all timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe DatosdelaEmpresa.Tests.dll -noshadow 2>&1 | tee "$salida"
 codigo=${PIPESTATUS[0]}
 linea=$(grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$salida" | tail -1)
 rm -f "$salida"
