@@ -5,7 +5,7 @@
 Module Ejemplo
     Sub Main(ByVal args As String())
         Dim conexion = UtilidadesNet.ConexionNet.AbrirConexion()._conexion
-        Dim idioma As String = IIf(args.Length > 0, args(0), "ESP")
+        Dim idioma As String = If(args.Length > 0, args(0), "ESP")
         Application.Run(DatosdelaEmpresa.frmPrincipal.Instance(conexion, "C", "BFEBFBFF000906EA", idioma))
     End Sub
 End Module
