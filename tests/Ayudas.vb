@@ -103,6 +103,11 @@ Public MustInherit Class PruebaPantalla
         Return contestados
     End Function
 
+    ''' <summary>Pulsa ACEPTAR CAMBIOS y cierra los mensajes que salgan.</summary>
+    Protected Shared Function Aceptar(ByVal pantalla As frmPrincipal) As List(Of Form)
+        Return Responder(Sub() Buscar(Of Button)(pantalla, "bt_aceptar").PerformClick(), Sub(f) f.Close())
+    End Function
+
     ''' <summary>Pulsa el botón del diálogo con ese texto, o lo cierra (mensajes).</summary>
     Protected Shared Sub Pulsar(ByVal dialogo As Form, ByVal texto As String)
         For Each b As Button In Todos(Of Button)(dialogo)

@@ -6,10 +6,6 @@ Public Class FacturacionElectronicaTests
         Return Responder(Sub() casilla.Checked = valor, Sub(f) Pulsar(f, boton))
     End Function
 
-    Private Function Aceptar(ByVal pantalla As frmPrincipal) As List(Of Form)
-        Return Responder(Sub() Buscar(Of Button)(pantalla, "bt_aceptar").PerformClick(), Sub(f) f.Close())
-    End Function
-
     <Fact>
     Public Sub TicketBai_ActivadoQuedaMarcadoYQuitaVeriFactuSinAviso()
         Ejecutar("UPDATE Parametros SET Valor = 'SI' WHERE Parametro = 'AutoFirma VeriFactu'")

@@ -2,10 +2,6 @@
 Public Class GrabarTests
     Inherits PruebaPantalla
 
-    Private Function Aceptar(ByVal pantalla As frmPrincipal) As List(Of Form)
-        Return Responder(Sub() Buscar(Of Button)(pantalla, "bt_aceptar").PerformClick(), Sub(f) f.Close())
-    End Function
-
     Private Function Reabrir(ByVal pantalla As frmPrincipal) As frmPrincipal
         Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
         Return AbrirPantalla()

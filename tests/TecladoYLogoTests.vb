@@ -70,7 +70,7 @@ Public Class TecladoYLogoTests
         Dim pequeño = CrearImagen(20)
         Assert.Single(ElegirLogo(foto, pequeño))
         Assert.Equal(pequeño, foto.Tag)
-        Responder(Sub() Buscar(Of Button)(pantalla, "bt_aceptar").PerformClick(), Sub(f) f.Close())
+        Aceptar(pantalla)
 
         Dim nombre = Path.GetFileName(pequeño)
         Assert.Equal(nombre, Leer("SELECT Logo FROM DatosEmpresaFacturacion"))
