@@ -84,6 +84,8 @@ Public Class FrmEliminarDatos
 
             If _INSTANCE Is Nothing Then
                 _INSTANCE = New frmPrincipal(conexion, disco, proc, idiomaTrad)
+                ' Closing that window clears the reference, so the next call builds a new one.
+                AddHandler _INSTANCE.FormClosed, Sub() _INSTANCE = Nothing
             Else
                 _INSTANCE.Activate()
             End If
@@ -162,13 +164,15 @@ Public Class FrmEliminarDatos
                 ' BDCreaPR is only replaced after OK with a non-empty file name.
                 If nombre.Length > 0 Then
                     bdrutaExplorador = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + nombre
-                    BDCreaPR = New OleDbConnection(bdrutaExplorador)
+                    Dim BDNueva As New OleDbConnection(bdrutaExplorador)
 
                     Try
-                        BDCreaPR.Open()
+                        BDNueva.Open()
+                        BDCreaPR = BDNueva
 
                     Catch excep As Exception
-                        'No hacemos nada
+                        'Se avisa abajo y BDCreaPR sigue con la conexión que tenía
+                        Throw
                     End Try
                 End If
 
@@ -215,19 +219,23 @@ Public Class FrmEliminarDatos
 
         BDCrea = New OleDbConnection(bdrutaConfiguracionExplorador)
         BDCrea.Open()
-        conexion = New UtilidadesNet.ConexionNet(BDCrea)
+        Try
+            conexion = New UtilidadesNet.ConexionNet(BDCrea)
 
-        misdataConfiguracion = conexion.ConsultaBD_DataTableReader("SELECT * FROM CONEXIONULTIMA")
+            misdataConfiguracion = conexion.ConsultaBD_DataTableReader("SELECT * FROM CONEXIONULTIMA")
 
-        ' Only the first row of CONEXIONULTIMA is used. Without rows, disco and procesador stay
-        ' empty.
-        If misdataConfiguracion.Read Then
-            disco = misdataConfiguracion.Item("Disco")
-            procesador = misdataConfiguracion.Item("Procesador")
+            ' Only the first row of CONEXIONULTIMA is used. Without rows, disco and procesador stay
+            ' empty.
+            If misdataConfiguracion.Read Then
+                disco = misdataConfiguracion.Item("Disco")
+                procesador = misdataConfiguracion.Item("Procesador")
 
-        End If
+            End If
+            misdataConfiguracion.Close()
 
-        BDCrea.Close()
+        Finally
+            BDCrea.Close()
+        End Try
     End Sub
 
     Private Sub _FrmEliminarDatos_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

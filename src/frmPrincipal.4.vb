@@ -33,8 +33,8 @@ Partial Public Class frmPrincipal
 
         'GUARDA LA FOTO SI HA HABIDO ALGUN CAMBIO
         If pic_foto.Tag <> "" Then
-            ' A failed copy does not stop the save. RutaFoto still holds the file name, so the
-            ' Logo column can name a file that never reached Imagenes.
+            ' A failed copy does not stop the save. If the file did not reach Imagenes, RutaFoto
+            ' is emptied and the Logo column keeps its stored value.
             On Error Resume Next
             name = pic_foto.Tag
             RutaFoto = System.IO.Path.GetFileName(name)
@@ -42,6 +42,7 @@ Partial Public Class frmPrincipal
             ' file that already exists under Imagenes.
             FileCopy(name, Application.StartupPath & "\Imagenes\" & RutaFoto)
             On Error GoTo 0
+            If Not File.Exists(Application.StartupPath & "\Imagenes\" & RutaFoto) Then RutaFoto = ""
         Else 'SALIMOS DE AQUI CUANDO NO SE PULSA EN CAMBIAR O ELIMINAR LOGO 
             ' No new picture was chosen, so the existing logo.bmp is shown again if it is
             ' present.
@@ -50,8 +51,7 @@ Partial Public Class frmPrincipal
                 name = pic_foto.Tag
                 RutaFoto = System.IO.Path.GetFileName(name)
             End If
-            ' On this path RutaFoto always ends empty, so the Logo column is written as an
-            ' empty string.
+            ' On this path RutaFoto always ends empty, so the Logo column keeps its stored value.
             RutaFoto = ""
         End If
         'GUARDA TODOS LOS DATOS DE LA EMPRESA
@@ -94,7 +94,7 @@ Partial Public Class frmPrincipal
         Consulta = Consulta & "Web='" & Replace(txt_web.Text, "'", "''") & "' ,"
         Consulta = Consulta & "Telefono='" & Replace(txt_telefono.Text, "'", "''") & "' ,"
         Consulta = Consulta & "CP='" & Replace(txt_cp.Text, "'", "''") & "' ,"
-        Consulta = Consulta & "Logo='" & Replace(RutaFoto, "'", "''") & "' ,"
+        If RutaFoto <> "" Then Consulta = Consulta & "Logo='" & Replace(RutaFoto, "'", "''") & "' ,"
         ' The Boolean is concatenated as the text "True" or "False".
         Consulta = Consulta & "Fact_completa='" & fact_completa & "' "
         Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("DatosEmpresaFacturacion", Consulta, "")
@@ -103,7 +103,7 @@ Partial Public Class frmPrincipal
         cmdTamaño.ExecuteNonQuery()
 
         'COMPRUEBA QUE EL ULTIMO NUM. DE FACTURA ACTUAL ES MAYOR O IGUAL AL QUE SE VA A GRABAR SINO ACTUALIZA LOS DATOS DE FACTURACION.
-        If CLng(txtNumFacInicial.Text) > UltimoNumFactura() Then
+        If IsNumeric(txtNumFacInicial.Text) AndAlso CLng(txtNumFacInicial.Text) > UltimoNumFactura() Then
             ConsultaFac = "UPDATE FacturaVenta Set "
             ConsultaFac = ConsultaFac & "factura='" & txtNumFacInicial.Text & "' "
             Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("FacturaVenta", ConsultaFac, "")
@@ -115,7 +115,7 @@ Partial Public Class frmPrincipal
         ' The receipt number is only checked and written when double numbering is on.
         If chkDobleNumeracion.Checked Then
             'COMPRUEBA QUE EL ULTIMO NUM. DE BOLETA ACTUAL ES MAYOR O IGUAL AL QUE SE VA A GRABAR SINO ACTUALIZA LOS DATOS DE FACTURACION.
-            If CLng(txtBoletaInicial.Text) > UltimoNumBoleta() Then
+            If IsNumeric(txtBoletaInicial.Text) AndAlso CLng(txtBoletaInicial.Text) > UltimoNumBoleta() Then
                 ConsultaFac = "UPDATE BoletaVenta Set "
                 ConsultaFac = ConsultaFac & "factura='" & txtBoletaInicial.Text & "' "
                 Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("BoletaVenta", ConsultaFac, "")
@@ -326,6 +326,7 @@ Partial Public Class frmPrincipal
         ' so this form waits until it closes.
         Dim frmEliminar As New FrmEliminarDatos(c16ddb025bab8dd7bed06e7bc6ff5b905, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, c1f0f05b2cad43004687908cb6a642499)
         Dim result As DialogResult = frmEliminar.ShowDialog()
+        frmEliminar.Dispose()
 
     End Sub
 End Class

@@ -280,11 +280,11 @@ Partial Public Class frmPrincipal
             If macro.Tag = "BARRA" Then tecla2 = 32
         Else
             Dim letra As Char = macro.Tag
-            ' Only boxes with exactly these names pass the key through
-            ' comprobaciones.textoSoloNumeros.
+            ' The postal code and telephone boxes pass the key through textoSoloNumeros, so a
+            ' letter gives no character there.
             Select Case txtDatos.Name
-                Case "txt_cpostal", "txtTelefono"
-                    letra = comprobaciones.textoSoloNumeros(macro.Tag)
+                Case "txt_cp", "txt_telefono"
+                    letra = c54867a4ab7ad8dde887676c17cdc8a8c.textoSoloNumeros(macro.Tag)
                 Case Else
 
             End Select
@@ -295,12 +295,12 @@ Partial Public Class frmPrincipal
         On Error Resume Next
         ' A read-only box keeps its text, but the buttons below still switch to edit mode.
         If Not txtDatos.ReadOnly Then
-            ' Backspace on empty text changes nothing, and an Enter code is never written into the
-            ' box.
+            ' Backspace on empty text changes nothing, and an Enter code or no character is never
+            ' written into the box.
             If tecla2 = Keys.Back And Len(txtDatos.Text) > 0 Then
                 txtDatos.Text = txtDatos.Text.Substring(0, Len(txtDatos.Text) - 1)
             Else
-                If tecla2 <> Keys.Back And tecla2 <> Keys.Enter Then
+                If tecla2 <> Keys.Back And tecla2 <> Keys.Enter And tecla2 <> 0 Then
                     txtDatos.Text = txtDatos.Text & Chr(tecla2)
                 End If
             End If

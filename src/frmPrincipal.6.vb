@@ -142,17 +142,17 @@ Partial Public Class frmPrincipal
 		Dim datos As DataTableReader
 		' Each pass runs its own query and fills at most one swatch. If a query returns no row,
 		' that swatch keeps the colour it already had.
-		For i = 1 To 8
+		For i = 1 To 9
 			' The query text is a fixed prefix with the swatch number added to the end, so the
 			' third pass ends in 3.
 			idtabla = c2116125bdef47f9f4bdc5304693b00c1(12601) & i
 			datos = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(idtabla)
 			If datos.Read Then
 				If i = 1 Then
-					' A DBNull column is read as 0 rather than as a colour triple. The column each
+					' A DBNull column is read as "0,0,0", black. The column each
 					' swatch reads is fixed by its branch, and swatches 1, 3 and 4 all read the
 					' same column.
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -165,7 +165,7 @@ Partial Public Class frmPrincipal
 					txt_color1.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 2 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -174,7 +174,7 @@ Partial Public Class frmPrincipal
 					txt_color2.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 3 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -183,7 +183,7 @@ Partial Public Class frmPrincipal
 					txt_color3.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 4 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -192,7 +192,7 @@ Partial Public Class frmPrincipal
 					txt_color4.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 5 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -201,7 +201,7 @@ Partial Public Class frmPrincipal
 					txt_color5.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 6 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -210,7 +210,7 @@ Partial Public Class frmPrincipal
 					txt_color6.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 7 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -219,7 +219,7 @@ Partial Public Class frmPrincipal
 					txt_color7.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 8 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)
@@ -228,7 +228,7 @@ Partial Public Class frmPrincipal
 					txt_color8.BackColor = Color.FromArgb(Rojo, Verde, Azul)
 				End If
 				If i = 9 Then
-					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753))), 0, datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753)))
+					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753)))
 					Dim strvalores As String = strdatos
 					Dim separado As String() = strvalores.Split(","c)
 					Dim Rojo As String = separado(0)

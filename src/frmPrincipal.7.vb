@@ -203,17 +203,18 @@ Partial Public Class frmPrincipal
                 Dim appath = FileD.FileName
                 If appath.Length > 0 Then
                     Dim cadena_conexion = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & appath
-                    _conexion = New OleDbConnection(cadena_conexion)
+                    Dim conexionNueva As New OleDbConnection(cadena_conexion)
                     Try
-                        ' If opening fails, nothing is reported and _conexion stays assigned to
-                        ' the new, closed connection.
-                        _conexion.Open()
+                        ' If opening fails, the error goes on to the message below and _conexion
+                        ' keeps the connection it had.
+                        conexionNueva.Open()
+                        _conexion = conexionNueva
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 End If
             Catch ex As Exception
-                ' Only errors from building the connection reach this message.
+                ' Errors from building or opening the connection reach this message.
                 Dim res = MessageBox.Show("Ruta de la base de datos seleccionada incorrecta " & ex.Message)
             End Try
         Else
@@ -246,15 +247,18 @@ Partial Public Class frmPrincipal
         Dim conexion As New OleDbConnection(cadena_conexion)
         ' Failures opening Contabilidad.mdb are not caught here and reach the caller.
         conexion.Open()
-        Dim conex As New UtilidadesNet.ConexionNet(conexion)
-        Dim rs As DataTableReader
-        rs = conex.ConsultaBD_DataTableReader("Select * FROM Config_Pers_Disco_Procesador")
-        ' Only the first row is used; any further rows are ignored.
-        If rs.Read Then
-            disco = rs("DISCO")
-            procesador = rs("PROCESADOR")
-        End If
-        conexion.Close()
+        Try
+            Dim conex As New UtilidadesNet.ConexionNet(conexion)
+            Dim rs As DataTableReader
+            rs = conex.ConsultaBD_DataTableReader("Select * FROM Config_Pers_Disco_Procesador")
+            ' Only the first row is used; any further rows are ignored.
+            If rs.Read Then
+                disco = rs("DISCO")
+                procesador = rs("PROCESADOR")
+            End If
+        Finally
+            conexion.Close()
+        End Try
     End Sub
 #End Region
 

@@ -75,6 +75,12 @@ Public Class TecladoYLogoTests
         Dim nombre = Path.GetFileName(pequeño)
         Assert.Equal(nombre, Leer("SELECT Logo FROM DatosEmpresaFacturacion"))
         Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Imagenes", nombre)))
+
+        Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
+        pantalla = AbrirPantalla()
+        Escribir(pantalla, "txt_nombre", "Otro nombre")
+        Aceptar(pantalla)
+        Assert.Equal(nombre, Leer("SELECT Logo FROM DatosEmpresaFacturacion"))
     End Sub
 
     <Fact>

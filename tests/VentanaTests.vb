@@ -21,6 +21,12 @@ Public Class VentanaTests
 
         segunda.Close()
         Assert.NotSame(segunda, AbrirPantalla())
+
+        Dim conexion = UtilidadesNet.ConexionNet.AbrirConexion()._conexion
+        Dim desdeEliminar = FrmEliminarDatos.Instance(conexion, "C", "BFEBFBFF000906EA", "ESP")
+        desdeEliminar.Show()
+        desdeEliminar.Close()
+        Assert.NotSame(desdeEliminar, FrmEliminarDatos.Instance(conexion, "C", "BFEBFBFF000906EA", "ESP"))
     End Sub
 
     <Fact>
