@@ -61,6 +61,12 @@ Public MustInherit Class PruebaPantalla
         Return pantalla
     End Function
 
+    ''' <summary>Pulsa Salir y vuelve a abrir la pantalla.</summary>
+    Protected Function Reabrir(ByVal pantalla As frmPrincipal) As frmPrincipal
+        Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
+        Return AbrirPantalla()
+    End Function
+
     Protected Shared Function Buscar(Of T As Control)(ByVal formulario As Control, ByVal nombre As String) As T
         Return CType(formulario.Controls.Find(nombre, True)(0), T)
     End Function

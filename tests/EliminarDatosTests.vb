@@ -21,8 +21,7 @@ Public Class EliminarDatosTests
         Assert.Equal("Empresa de Ejemplo S.L.", Leer("SELECT Nombre FROM DatosEmpresaFacturacion"))
         Assert.Equal(1L, Leer("SELECT Eliminar_datos FROM configuracion"))
 
-        Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
-        pantalla = AbrirPantalla()
+        pantalla = Reabrir(pantalla)
         Assert.False(Buscar(Of Button)(pantalla, "bt_eliminardatosprueba").Visible)
         Assert.Equal("Su Ultimo Número es :0", Buscar(Of Label)(pantalla, "lb_ultimonumero").Text)
     End Sub

@@ -56,8 +56,7 @@ Public Class FacturacionElectronicaTests
 
         Assert.Equal("SI", Leer("SELECT Valor FROM Parametros WHERE Parametro = 'AutoFirma TicketBai'"))
         Assert.Equal(70L, Leer("SELECT Codigo FROM Incidencias"))
-        Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
-        Assert.True(Buscar(Of CheckBox)(AbrirPantalla(), "chkTicketBai").Checked)
+        Assert.True(Buscar(Of CheckBox)(Reabrir(pantalla), "chkTicketBai").Checked)
     End Sub
 
     <Fact>

@@ -2,11 +2,6 @@
 Public Class GrabarTests
     Inherits PruebaPantalla
 
-    Private Function Reabrir(ByVal pantalla As frmPrincipal) As frmPrincipal
-        Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
-        Return AbrirPantalla()
-    End Function
-
     <Fact>
     Public Sub Aceptar_GrabaLosDatosYAlReabrirSeVen()
         Dim pantalla = AbrirPantalla()

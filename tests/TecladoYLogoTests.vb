@@ -76,8 +76,7 @@ Public Class TecladoYLogoTests
         Assert.Equal(nombre, Leer("SELECT Logo FROM DatosEmpresaFacturacion"))
         Assert.True(File.Exists(Path.Combine(Application.StartupPath, "Imagenes", nombre)))
 
-        Buscar(Of Button)(pantalla, "bt_salir").PerformClick()
-        pantalla = AbrirPantalla()
+        pantalla = Reabrir(pantalla)
         Escribir(pantalla, "txt_nombre", "Otro nombre")
         Aceptar(pantalla)
         Assert.Equal(nombre, Leer("SELECT Logo FROM DatosEmpresaFacturacion"))
