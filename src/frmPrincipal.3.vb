@@ -5,7 +5,6 @@ Imports UtilidadesNet
 Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
-    Private CONEXIONK As ConexionNet
     Private Nomcaja As String
     Private CodEmpresa As String
     Private NombreImagendelusuario As String
@@ -17,7 +16,6 @@ Partial Public Class frmPrincipal
     Private MOSTRARINCLUYENDO As Boolean
     Private VERIFACTU As Boolean
     Private PRIMERNUMFACT As Integer
-    Private rjro As ColorearNet
     Private empresa As String
     Private cod_fiscal As String
     Private NombreEmpresa As String
@@ -34,7 +32,7 @@ Partial Public Class frmPrincipal
         ' CodEmpresa is concatenated straight into the query text.
         Dim sql As String = Constantes.Consulta.Select.IMG_DE_NOMBRE_EMPRE & CodEmpresa & Constantes.Consulta.From.IMG_DE_NOMBRE_EMPRE_Where
 
-        Dim dr4 As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(sql)
+        Dim dr4 As DataTableReader = _conexNet.ConsultaBD_DataTableReader(sql)
 
         ' With no stored row, the sheet size defaults to A4 and a row is inserted, so opening the
         ' screen can write to the database.
@@ -42,12 +40,12 @@ Partial Public Class frmPrincipal
             codp = dr4.Item("ESPR_PATH_IMG")
         Else
             codp = Constantes.Varios.TAMAÑO_HOJA_A4
-            c8c325b12392febcfa2a4701dd2b933cf.GrabacionBD(Constantes.Inserciones.Insert.IMG_EMPRE)
+            _conexNet.GrabacionBD(Constantes.Inserciones.Insert.IMG_EMPRE)
         End If
 
         chkDobleNumeracion.Checked = False
         sql = Constantes.Consulta.Where.BOLETA_INICIAL_ON
-        dr4 = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(sql)
+        dr4 = _conexNet.ConsultaBD_DataTableReader(sql)
         If dr4.Read Then
             chkDobleNumeracion.Checked = True
         Else
@@ -93,7 +91,7 @@ Partial Public Class frmPrincipal
 
 
         Dim sqlFotos As String = Constantes.Consulta.Select.FOTOS_DE_LAS_EMPRESAS
-        Dim dr3 As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(sqlFotos)
+        Dim dr3 As DataTableReader = _conexNet.ConsultaBD_DataTableReader(sqlFotos)
         ' Every row overwrites the same controls, so the last row read is the one shown.
         While dr3.Read
             If Not IsDBNull(dr3.Item("img_nombre_archivo")) Then
@@ -142,7 +140,7 @@ Partial Public Class frmPrincipal
 
 
         Dim sqlNumeros As String = Constantes.Consulta.Select.ULTIMO_REPOSO_ANYADIDOXEND
-        Dim dr4b As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(sqlNumeros)
+        Dim dr4b As DataTableReader = _conexNet.ConsultaBD_DataTableReader(sqlNumeros)
 
 
         If dr4b.Read Then
@@ -154,7 +152,7 @@ Partial Public Class frmPrincipal
         dr4b.Close()
 
         sqlNumeros = Constantes.Consulta.Select.ULTIMO_REPOSO_ANYADIDOXEND_BOLETAS
-        dr4b = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(sqlNumeros)
+        dr4b = _conexNet.ConsultaBD_DataTableReader(sqlNumeros)
 
 
         If dr4b.Read Then
@@ -169,7 +167,7 @@ Partial Public Class frmPrincipal
         lblUltBoleta.Text = "Su Ultimo Número de Boletas es :" & UltimoNumBoleta()
         ' The key is empresa and cod_fiscal joined with no separator. When no row is found,
         ' NUMEROFAC and PRIMERNUMFACT keep their previous values.
-        Dim drNuevo As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader("SELECT NUM_FAC_INICIAL, PRIMER_NUM_FAC_ST FROM FECHAS_NUM_FACTURA where  empre_num_key = " & empresa & cod_fiscal & Constantes.Consulta.Where.FECHAS_NUM_FACTURA_FIN)
+        Dim drNuevo As DataTableReader = _conexNet.ConsultaBD_DataTableReader("SELECT NUM_FAC_INICIAL, PRIMER_NUM_FAC_ST FROM FECHAS_NUM_FACTURA where  empre_num_key = " & empresa & cod_fiscal & Constantes.Consulta.Where.FECHAS_NUM_FACTURA_FIN)
         If drNuevo.Read Then
             NUMEROFAC = drNuevo.Item("NUM_FAC_INICIAL")
             ' A null first number is stored as -1.
@@ -179,7 +177,7 @@ Partial Public Class frmPrincipal
         coloresfondo()
 
         Dim PAIScod_pais As String = ""
-        drNuevo = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(Constantes.Consulta.Select.CONSULTA_PAIS)
+        drNuevo = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.CONSULTA_PAIS)
 
         If drNuevo.Read Then
             ' The country is taken from the NOMBRE_EMP column of this query. The comparison is
@@ -197,7 +195,7 @@ Partial Public Class frmPrincipal
             End If
 
         End If
-        drNuevo = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(Constantes.Consulta.Select.RECTIFICATIVA)
+        drNuevo = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.RECTIFICATIVA)
         If drNuevo.Read Then
             If drNuevo.Item(Constantes.Campos.LINEAS_CUADRAN) = Constantes.Varios.SI Then
                 chkTicketBai.Checked = True
@@ -208,11 +206,11 @@ Partial Public Class frmPrincipal
         Else
             ' A missing row is treated as "no" and written back, so the next load finds it.
             chkTicketBai.Checked = False
-            c8c325b12392febcfa2a4701dd2b933cf.GrabacionBD(Constantes.Inserciones.Insert.RECTIFICATIVA_NO)
+            _conexNet.GrabacionBD(Constantes.Inserciones.Insert.RECTIFICATIVA_NO)
 
         End If
         drNuevo.Close()
-        drNuevo = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(Constantes.Consulta.Select.VERIFACTU)
+        drNuevo = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.VERIFACTU)
         If drNuevo.Read Then
             If drNuevo.Item(Constantes.Campos.LINEAS_CUADRAN) = Constantes.Varios.SI Then
                 chkVeriFactu.Checked = True
@@ -223,7 +221,7 @@ Partial Public Class frmPrincipal
         Else
             ' A missing VeriFactu row is treated as "no" and VERIFACTU_NO is written.
             chkVeriFactu.Checked = False
-            c8c325b12392febcfa2a4701dd2b933cf.GrabacionBD(Constantes.Inserciones.Update.VERIFACTU_NO)
+            _conexNet.GrabacionBD(Constantes.Inserciones.Update.VERIFACTU_NO)
 
         End If
         drNuevo.Close()
@@ -260,7 +258,7 @@ Partial Public Class frmPrincipal
     Public Sub CargarCheckFacturasRect()
         chkFacturasRect.Checked = False
 
-        Dim dr4 As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(Constantes.Antes.SAL_RECTIFICATIVA)
+        Dim dr4 As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Antes.SAL_RECTIFICATIVA)
         If dr4.Read Then
             If Not IsDBNull(dr4.Item(Constantes.Campos.LINEAS_CUADRAN)) Then
                 If dr4.Item(Constantes.Campos.LINEAS_CUADRAN).ToString.Length > 0 Then
@@ -278,7 +276,7 @@ Partial Public Class frmPrincipal
     Function UltimoNumFactura() As Long
         UltimoNumFactura = 0
 
-        Dim dr As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(Constantes.Consulta.Select.NUM_FACT_INICIAL)
+        Dim dr As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.NUM_FACT_INICIAL)
 
         If dr.Read Then
             UltimoNumFactura = IIf(IsDBNull(dr.Item(Constantes.Campos.NUM_FAC_INICIAL)), Constantes.Varios.NUMERO_CERO, dr.Item(Constantes.Campos.NUM_FAC_INICIAL))
@@ -289,7 +287,7 @@ Partial Public Class frmPrincipal
         UltimoNumBoleta = 0
 
 
-        Dim dr As DataTableReader = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(Constantes.Consulta.Select.NUM_FACT_INICIAL_BOLETAS)
+        Dim dr As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.NUM_FACT_INICIAL_BOLETAS)
 
         If dr.Read Then
             UltimoNumBoleta = IIf(IsDBNull(dr.Item(Constantes.Campos.NUM_FAC_INICIAL)), Constantes.Varios.NUMERO_CERO, dr.Item(Constantes.Campos.NUM_FAC_INICIAL))
@@ -312,7 +310,7 @@ Partial Public Class frmPrincipal
             ' colorcajatexto runs before txt_nif gets the focus colour, so that colour is the last
             ' one applied.
             colorcajatexto()
-            txt_nif.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_nif.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 

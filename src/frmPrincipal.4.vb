@@ -97,8 +97,8 @@ Partial Public Class frmPrincipal
         If RutaFoto <> "" Then Consulta = Consulta & "Logo='" & Replace(RutaFoto, "'", "''") & "' ,"
         ' The Boolean is concatenated as the text "True" or "False".
         Consulta = Consulta & "Fact_completa='" & fact_completa & "' "
-        Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("DatosEmpresaFacturacion", Consulta, "")
-        Dim cmdTamaño As New OleDbCommand("UPDATE EmpresaImpresion SET ESPR_PATH_IMG = ?", c16ddb025bab8dd7bed06e7bc6ff5b905)
+        Call _conexNet.Update_BD_Local("DatosEmpresaFacturacion", Consulta, "")
+        Dim cmdTamaño As New OleDbCommand("UPDATE EmpresaImpresion SET ESPR_PATH_IMG = ?", _conexion)
         cmdTamaño.Parameters.AddWithValue("ESPR_PATH_IMG", Tamaño)
         cmdTamaño.ExecuteNonQuery()
 
@@ -106,7 +106,7 @@ Partial Public Class frmPrincipal
         If IsNumeric(txtNumFacInicial.Text) AndAlso CLng(txtNumFacInicial.Text) > UltimoNumFactura() Then
             ConsultaFac = "UPDATE FacturaVenta Set "
             ConsultaFac = ConsultaFac & "factura='" & txtNumFacInicial.Text & "' "
-            Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("FacturaVenta", ConsultaFac, "")
+            Call _conexNet.Update_BD_Local("FacturaVenta", ConsultaFac, "")
         Else
             MsgBox("No puede actualizar la factura porque el numero de factura inicial es menor que el último número de factura creado" & vbNewLine &
                    "Introduzca un numero de factura mayor para la siguiente factura.", MsgBoxStyle.Information, "Información")
@@ -118,7 +118,7 @@ Partial Public Class frmPrincipal
             If IsNumeric(txtBoletaInicial.Text) AndAlso CLng(txtBoletaInicial.Text) > UltimoNumBoleta() Then
                 ConsultaFac = "UPDATE BoletaVenta Set "
                 ConsultaFac = ConsultaFac & "factura='" & txtBoletaInicial.Text & "' "
-                Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("BoletaVenta", ConsultaFac, "")
+                Call _conexNet.Update_BD_Local("BoletaVenta", ConsultaFac, "")
             Else
                 MsgBox("No puede actualizar la boleta porque el numero de boleta inicial es menor que el último número de boleta creado" & vbNewLine &
                        "Introduzca un numero de boleta mayor para la siguiente facura rápida.", MsgBoxStyle.Information, "Información")
@@ -189,10 +189,10 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub GrabacionBD(ByVal registro As String)
         Dim campos As String() = Split(registro, ",")
-        Dim cmd As New OleDbCommand("DELETE FROM Parametros WHERE Parametro = ?", c16ddb025bab8dd7bed06e7bc6ff5b905)
+        Dim cmd As New OleDbCommand("DELETE FROM Parametros WHERE Parametro = ?", _conexion)
         cmd.Parameters.AddWithValue("Parametro", Trim(campos(0)))
         cmd.ExecuteNonQuery()
-        cmd = New OleDbCommand("INSERT INTO Parametros (Parametro, Valor, Activo) VALUES (?, ?, ?)", c16ddb025bab8dd7bed06e7bc6ff5b905)
+        cmd = New OleDbCommand("INSERT INTO Parametros (Parametro, Valor, Activo) VALUES (?, ?, ?)", _conexion)
         cmd.Parameters.AddWithValue("Parametro", Trim(campos(0)))
         cmd.Parameters.AddWithValue("Valor", Trim(campos(1)))
         cmd.Parameters.AddWithValue("Activo", CInt(Trim(campos(2))))
@@ -324,7 +324,7 @@ Partial Public Class frmPrincipal
     Private Sub bt_eliminardatosprueba_Click(sender As Object, e As EventArgs) Handles bt_eliminardatosprueba.Click
         ' The dialog receives the current connection and company values and is shown modally,
         ' so this form waits until it closes.
-        Dim frmEliminar As New FrmEliminarDatos(c16ddb025bab8dd7bed06e7bc6ff5b905, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, c1f0f05b2cad43004687908cb6a642499)
+        Dim frmEliminar As New FrmEliminarDatos(_conexion, _disco, _procesador, _idioma)
         Dim result As DialogResult = frmEliminar.ShowDialog()
         frmEliminar.Dispose()
 

@@ -1,15 +1,10 @@
 Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
-    Dim bd As UtilidadesNet.ConexionNet
     ''' <summary>
     ''' This is the target of the on-screen keyboard, set whenever one of the data boxes gets focus.
     ''' </summary>
     Dim txtDatos As TextBox
-    ''' <summary>
-    ''' This shared reference to the open form is cleared in FormClosing.
-    ''' </summary>
-    Private Shared instancia As frmPrincipal
 
 #Region "ENTRADAS/SALIDAS"
     Private Sub txt_nombre_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nombre.Click, txt_nombre.Enter
@@ -17,67 +12,67 @@ Partial Public Class frmPrincipal
         ' The focus colour is set after colorcajatexto so it is the last colour applied to this
         ' box.
         colorcajatexto()
-        txt_nombre.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_nombre.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_nif_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nif.Click, txt_nif.Enter
         txt_nif.Focus()
         colorcajatexto()
-        txt_nif.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_nif.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_direccion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_direccion.Click, txt_direccion.Enter
         txt_direccion.Focus()
         colorcajatexto()
-        txt_direccion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_direccion.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_poblacion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_poblacion.Click, txt_poblacion.Enter
         txt_poblacion.Focus()
         colorcajatexto()
-        txt_poblacion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_poblacion.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_provincia_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_provincia.Click, txt_provincia.Enter
         txt_provincia.Focus()
         colorcajatexto()
-        txt_provincia.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_provincia.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_pais_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_pais.Click, txt_pais.Enter
         txt_pais.Focus()
         colorcajatexto()
-        txt_pais.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_pais.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_cp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_cp.Click, txt_cp.Enter
         txt_cp.Focus()
         colorcajatexto()
-        txt_cp.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_cp.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_telefono_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_telefono.Click, txt_telefono.Enter
         txt_telefono.Focus()
         colorcajatexto()
-        txt_telefono.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_telefono.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_mail_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_mail.Click, txt_mail.Enter
         txt_mail.Focus()
         colorcajatexto()
-        txt_mail.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_mail.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txt_web_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_web.Click, txt_web.Enter
         txt_web.Focus()
         colorcajatexto()
-        txt_web.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txt_web.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
     Private Sub txtNumFacInicial_Click(sender As Object, e As EventArgs) Handles txtNumFacInicial.Click, txtNumFacInicial.Enter
         txtNumFacInicial.Focus()
         colorcajatexto()
-        txtNumFacInicial.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        txtNumFacInicial.BackColor = _Cambiar_Color.ObtenerColor_Foco
     End Sub
 
 #Region "saltos de texto"
@@ -92,7 +87,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_direccion.Focus()
             colorcajatexto()
-            txt_direccion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_direccion.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -104,7 +99,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_poblacion.Focus()
             colorcajatexto()
-            txt_poblacion.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_poblacion.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -116,7 +111,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_provincia.Focus()
             colorcajatexto()
-            txt_provincia.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_provincia.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -129,7 +124,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_pais.Focus()
             colorcajatexto()
-            txt_pais.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_pais.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -141,7 +136,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_cp.Focus()
             colorcajatexto()
-            txt_cp.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_cp.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -153,7 +148,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_telefono.Focus()
             colorcajatexto()
-            txt_telefono.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_telefono.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -165,7 +160,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_mail.Focus()
             colorcajatexto()
-            txt_mail.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_mail.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -177,7 +172,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_web.Focus()
             colorcajatexto()
-            txt_web.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_web.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -189,7 +184,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txtNumFacInicial.Focus()
             colorcajatexto()
-            txtNumFacInicial.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txtNumFacInicial.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 
@@ -201,7 +196,7 @@ Partial Public Class frmPrincipal
         If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
             txt_nombre.Focus()
             colorcajatexto()
-            txt_nombre.BackColor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+            txt_nombre.BackColor = _Cambiar_Color.ObtenerColor_Foco
         End If
     End Sub
 #End Region
@@ -245,7 +240,7 @@ Partial Public Class frmPrincipal
         pic_foto.Image = Nothing
         ' The Tag is cleared together with the image so the box no longer holds a logo reference.
         pic_foto.Tag = ""
-        Call c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local("DatosEmpresaFacturacion", "Logo=''", "", False, "", False, "", "", "", -1)
+        Call _conexNet.Update_BD_Local("DatosEmpresaFacturacion", "Logo=''", "", False, "", False, "", "", "", -1)
     End Sub
 
 #Region "teclados virtuales"
@@ -284,7 +279,7 @@ Partial Public Class frmPrincipal
             ' letter gives no character there.
             Select Case txtDatos.Name
                 Case "txt_cp", "txt_telefono"
-                    letra = c54867a4ab7ad8dde887676c17cdc8a8c.textoSoloNumeros(macro.Tag)
+                    letra = comprobaciones.textoSoloNumeros(macro.Tag)
                 Case Else
 
             End Select
@@ -323,7 +318,7 @@ Partial Public Class frmPrincipal
         txtDatos = sender
         ' backcolor and SelectAll are reached through late binding on sender, so every control
         ' wired to this handler must be a TextBox.
-        sender.backcolor = cd2965f9587991264464a2c52eaa7cb7d.ObtenerColor_Foco
+        sender.backcolor = _Cambiar_Color.ObtenerColor_Foco
         ' Selecting all the text lets a physical key or an on-screen key replace the whole value.
         sender.SelectAll()
     End Sub
@@ -331,6 +326,6 @@ Partial Public Class frmPrincipal
     Private Sub QuitarColorcontenido(sender As Object, e As EventArgs) Handles txt_nombre.LostFocus, txt_mail.LostFocus, txt_nif.LostFocus, txt_cp.LostFocus, txt_poblacion.LostFocus, txtNumFacInicial.LostFocus, txt_pais.LostFocus, txt_provincia.LostFocus, txt_web.LostFocus, txt_telefono.LostFocus, txt_direccion.LostFocus, txtBoletaInicial.LostFocus
         ' This restores the normal colour when the box loses focus, undoing the focus colour set
         ' on entry.
-        sender.backcolor = cd2965f9587991264464a2c52eaa7cb7d.ObtenercolorTextBox
+        sender.backcolor = _Cambiar_Color.ObtenercolorTextBox
     End Sub
 End Class

@@ -5,10 +5,6 @@ Partial Public Class frmPrincipal
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' Used both to save the chosen number and to read the swatch colours.
-	''' </summary>
-	Private ConsultaDB As ConexionNet
-	''' <summary>
 	''' Holds the last colour text read. It is overwritten for each swatch, so after the loop it
 	''' holds only the final one.
 	''' </summary>
@@ -146,7 +142,7 @@ Partial Public Class frmPrincipal
 			' The query text is a fixed prefix with the swatch number added to the end, so the
 			' third pass ends in 3.
 			idtabla = c2116125bdef47f9f4bdc5304693b00c1(12601) & i
-			datos = c8c325b12392febcfa2a4701dd2b933cf.ConsultaBD_DataTableReader(idtabla)
+			datos = _conexNet.ConsultaBD_DataTableReader(idtabla)
 			If datos.Read Then
 				If i = 1 Then
 					' A DBNull column is read as "0,0,0", black. The column each
@@ -256,7 +252,7 @@ Partial Public Class frmPrincipal
 		' The filter joins the two stored fields, so both must be set before any click saves a
 		' choice.
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		' The repaint comes after the save, so if the update throws, the labels keep showing the
 		' previous choice.
 		coloresfondo()
@@ -266,7 +262,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 3
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -274,7 +270,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 2
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -282,7 +278,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 4
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -290,7 +286,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 5
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -298,7 +294,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 6
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -306,7 +302,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 7
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -314,7 +310,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 8
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -325,7 +321,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 9
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		c8c325b12392febcfa2a4701dd2b933cf.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 

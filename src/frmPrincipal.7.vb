@@ -11,7 +11,6 @@ Partial Public Class frmPrincipal
     Private cambiarCheck As Boolean
     Private _conexion As OleDbConnection
     Private _conBaseInformes As OleDbConnection
-    Dim _r As RedimensionarNet
     Dim _colorear As ColorearNet
     Dim _disco As String
     Dim _procesador As String
@@ -22,6 +21,10 @@ Partial Public Class frmPrincipal
 #End Region
 
 #Region "Singleton"
+    ''' <summary>
+    ''' Vble sobre la que se define los objetos del formularios para controlar la instanciación y no abrirlo más de una vez
+    ''' </summary>
+    ''' <remarks></remarks>
     Private Shared _Instance As frmPrincipal
 
     Public Shared ReadOnly Property Instance(ByVal conexion As OleDbConnection, ByVal disco As String, _
@@ -54,7 +57,7 @@ Partial Public Class frmPrincipal
                 cambiarCheck = False
                 Dim ubicacion As New Point(0, 0)
                 Dim tamaño As New Size(645, 382)
-                Dim frm As New FacturacionElectronicaPV.frmActivarTB(c8c325b12392febcfa2a4701dd2b933cf._conexion, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, "0", ubicacion, tamaño)
+                Dim frm As New FacturacionElectronicaPV.frmActivarTB(_conexNet._conexion, _disco, _procesador, "0", ubicacion, tamaño)
                 Dim resultado = frm.ShowDialog()
                 ' The ShowDialog result is ignored. The box stays ticked only if the dialog set
                 ' ActivarTicketbai, so closing it any other way undoes the tick.
@@ -66,7 +69,7 @@ Partial Public Class frmPrincipal
             Else
                 Dim ubicacion As New Point(0, 0)
                 Dim tamaño As New Size(645, 384)
-                Dim frmAviso As New frmAvisoQuitarTB(c16ddb025bab8dd7bed06e7bc6ff5b905, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, c010df4054a3440f976116b4e82a67aac, c1f0f05b2cad43004687908cb6a642499, ubicacion, tamaño)
+                Dim frmAviso As New frmAvisoQuitarTB(_conexion, _disco, _procesador, _Redimensionar, _idioma, ubicacion, tamaño)
                 Dim resultado = frmAviso.ShowDialog()
             End If
             ' Any change made by the user puts the form in accept/cancel mode and hides exit and
@@ -83,7 +86,7 @@ Partial Public Class frmPrincipal
             If chkFacturasRect.Checked Then
                 Dim ubicacion As New Point(0, 0)
                 Dim tamaño As New Size(645, 382)
-                Dim frm As New frmActivarFactRect(c8c325b12392febcfa2a4701dd2b933cf._conexion, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, c010df4054a3440f976116b4e82a67aac, "0", ubicacion, tamaño)
+                Dim frm As New frmActivarFactRect(_conexNet._conexion, _disco, _procesador, _Redimensionar, "0", ubicacion, tamaño)
                 ' Only Cancel reverts the tick. Unticking corrective invoices opens no dialog.
                 If frm.ShowDialog() = DialogResult.Cancel Then
                     cambiarCheck = True
@@ -108,7 +111,7 @@ Partial Public Class frmPrincipal
                     cambiarCheck = False
                     Dim ubicacion As New Point(0, 0)
                     Dim tamaño As New Size(750, 550)
-                    Dim frm As New FacturacionElectronicaPV.frmActivarVF(c8c325b12392febcfa2a4701dd2b933cf._conexion, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, "0", ubicacion, tamaño)
+                    Dim frm As New FacturacionElectronicaPV.frmActivarVF(_conexNet._conexion, _disco, _procesador, "0", ubicacion, tamaño)
                     Dim resultado = frm.ShowDialog()
                     If Not frm.ActivarVerifactu Then
                         cambiarCheck = True
@@ -118,7 +121,7 @@ Partial Public Class frmPrincipal
                 Else
                     Dim ubicacion As New Point(0, 0)
                     Dim tamaño As New Size(645, 384)
-                    Dim frmAviso As New FacturacionElectronicaPV.frmAvisoQuitarVF(c16ddb025bab8dd7bed06e7bc6ff5b905, c15b4880dfa85a9a37665ac210beea30f, c11f2a664e08cfb0fc71385b86c2bdddf, c1f0f05b2cad43004687908cb6a642499, ubicacion, tamaño)
+                    Dim frmAviso As New FacturacionElectronicaPV.frmAvisoQuitarVF(_conexion, _disco, _procesador, _idioma, ubicacion, tamaño)
                     frmAviso.ShowDialog()
                 End If
                 bt_aceptar.Visible = True
@@ -147,11 +150,11 @@ Partial Public Class frmPrincipal
         ' Whatever ObtenerDimensiones leaves in these two locals becomes the reference size for
         ' the first scaling.
         Dim escalasAlto1 = Me._altoorigen
-        c010df4054a3440f976116b4e82a67aac.ObtenerDimensiones(escalas1, escalasAlto1)
+        _Redimensionar.ObtenerDimensiones(escalas1, escalasAlto1)
         Me._altoorigen = escalasAlto1
         Me._anchoorigen = escalas1
 
-        c010df4054a3440f976116b4e82a67aac.CambiarTamaño(Me, Me.Width, Me.Height, Me._anchoorigen, Me._altoorigen, True)
+        _Redimensionar.CambiarTamaño(Me, Me.Width, Me.Height, Me._anchoorigen, Me._altoorigen, True)
         ' After scaling, the current size becomes the new reference so later resizes are measured
         ' from here.
         Me._anchoorigen = Me.Width
@@ -171,10 +174,10 @@ Partial Public Class frmPrincipal
 
     Private Sub CambiarIdiomas()
         '   Si el idioma no está en Español lo traducimos
-        If Me.c1f0f05b2cad43004687908cb6a642499 <> "0" Then
+        If Me._idioma <> "0" Then
             'Instanciamos la claseidiomas.
             _idiomas = New IdiomasNet
-            _idiomas.TraducirFormulario(c16ddb025bab8dd7bed06e7bc6ff5b905, Me)
+            _idiomas.TraducirFormulario(_conexion, Me)
         End If
     End Sub
 
@@ -226,7 +229,7 @@ Partial Public Class frmPrincipal
         Dim nombre As String = ""
         ' This keeps the file name up to the first dot, in upper case: "Contabilidad.mdb" gives
         ' "CONTABILIDAD" and "a.b.accdb" gives "A". The connection must already be set.
-        nombre = Split(System.IO.Path.GetFileName(c16ddb025bab8dd7bed06e7bc6ff5b905.DataSource), ".")(0)
+        nombre = Split(System.IO.Path.GetFileName(_conexion.DataSource), ".")(0)
         Return UCase(nombre)
     End Function
 
@@ -276,7 +279,7 @@ Partial Public Class frmPrincipal
         Me.Width = Me._anchoorigen
         Me.Height = Me._altoorigen
 
-        c010df4054a3440f976116b4e82a67aac.CambiarTamaño(Me, Me._anchoorigen, Me._altoorigen, escalas, escalasAlto, True)
+        _Redimensionar.CambiarTamaño(Me, Me._anchoorigen, Me._altoorigen, escalas, escalasAlto, True)
         ' The reached size becomes the reference for the next drag.
         Me._anchoorigen = Me.Width
         Me._altoorigen = Me.Height

@@ -22,7 +22,6 @@ Partial Public Class frmPrincipal
     ' 21/06/21 Añadimos nuevos tamaños de ticket
     ' 17/12/21 Añadimos campo FacturasRect
     '================================================================
-    Private oConn As ConexionNet                                'Conexion a la BBDD
     ''' <summary>
     ''' String fields in this class start as Nothing until assigned. Calling a member such as Trim
     ''' or Length on one before then throws NullReferenceException.
@@ -36,7 +35,7 @@ Partial Public Class frmPrincipal
     ''' it.
     ''' </summary>
     Dim cajatxt As TextBox
-    Dim comprobaciones As ComprobacionesNet                     'Objeto de la clase comprobaciones
+    Dim comprobaciones As New ComprobacionesNet                 'Objeto de la clase comprobaciones
     Private xPermiso As String                                  'Permiso de acceso
     ''' <summary>
     ''' Integer and Long fields start at 0, and Boolean fields start at False, until the code
@@ -74,7 +73,7 @@ Partial Public Class frmPrincipal
     Private xVariable As String                                 'variable para crear la conexion                        
     Private xMantenimiento As String                            'Mantenimiento de las tablas
     Private xArea As String                                     'Variable para saber si usamos Areas o no      
-    Private _Idioma As IdiomasNet
+    Private _idioma As String
     ''' <summary>
     ''' Until assigned, both colours hold the default Color, which is Color.Empty (IsEmpty is True,
     ''' ToArgb is 0), not a visible black.
