@@ -10,11 +10,11 @@ Partial Public Class frmPrincipal
     Private NombreImagendelusuario As String
     Private NUMEROFAC As Integer
     Private bdcerrada As Boolean
-    Private TIMBRECONTADORTOT As Boolean
-    Private TIMBRECONTADORREST As Boolean
-    Private NUMEROFACO As Long
-    Private MOSTRARINCLUYENDO As Boolean
-    Private VERIFACTU As Boolean
+    Private parametroFactRect As Boolean
+    Private parametroTBAI As Boolean
+    Private parametroNumFac As Long
+    Private parametroIncluidos As Boolean
+    Private parametroVeriFact As Boolean
     Private PRIMERNUMFACT As Integer
     Private empresa As String
     Private cod_fiscal As String
@@ -116,16 +116,16 @@ Partial Public Class frmPrincipal
                 On Error GoTo 0
 
             End If
-            txt_nombre.Text = IIf(IsDBNull(dr3.Item("NOMBRE_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("NOMBRE_EMP"))
-            txt_nif.Text = IIf(IsDBNull(dr3.Item("NIF_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("NIF_EMP"))
-            txt_direccion.Text = IIf(IsDBNull(dr3.Item(Constantes.Campos.DIR_EMP)), Constantes.Varios.ESPACIO_CADENAS, dr3.Item(Constantes.Campos.DIR_EMP))
-            txt_poblacion.Text = IIf(IsDBNull(dr3.Item("POB_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("POB_EMP"))
-            txt_provincia.Text = IIf(IsDBNull(dr3.Item("PROV_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("PROV_EMP"))
-            txt_pais.Text = IIf(IsDBNull(dr3.Item("PAIS_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("PAIS_EMP"))
-            txt_cp.Text = IIf(IsDBNull(dr3.Item("CP_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("CP_EMP"))
-            txt_telefono.Text = IIf(IsDBNull(dr3.Item("TEL_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("TEL_EMP"))
-            txt_mail.Text = IIf(IsDBNull(dr3.Item("MAIL_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("MAIL_EMP"))
-            txt_web.Text = IIf(IsDBNull(dr3.Item("WEB_EMP")), Constantes.Varios.ESPACIO_CADENAS, dr3.Item("WEB_EMP"))
+            txt_nombre.Text = IIf(IsDBNull(dr3.Item("NOMBRE_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("NOMBRE_EMP"))
+            txt_nif.Text = IIf(IsDBNull(dr3.Item("NIF_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("NIF_EMP"))
+            txt_direccion.Text = IIf(IsDBNull(dr3.Item(Constantes.Campos.DIR_EMP)), Constantes.Varios.CADENA_VACIA, dr3.Item(Constantes.Campos.DIR_EMP))
+            txt_poblacion.Text = IIf(IsDBNull(dr3.Item("POB_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("POB_EMP"))
+            txt_provincia.Text = IIf(IsDBNull(dr3.Item("PROV_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("PROV_EMP"))
+            txt_pais.Text = IIf(IsDBNull(dr3.Item("PAIS_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("PAIS_EMP"))
+            txt_cp.Text = IIf(IsDBNull(dr3.Item("CP_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("CP_EMP"))
+            txt_telefono.Text = IIf(IsDBNull(dr3.Item("TEL_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("TEL_EMP"))
+            txt_mail.Text = IIf(IsDBNull(dr3.Item("MAIL_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("MAIL_EMP"))
+            txt_web.Text = IIf(IsDBNull(dr3.Item("WEB_EMP")), Constantes.Varios.CADENA_VACIA, dr3.Item("WEB_EMP"))
             ' A null value becomes the string "False", which converts to a Boolean False on
             ' assignment.
             mostrarincluidos = IIf(IsDBNull(dr3.Item("MOSTRAR_INCLUIDOS")), "False", dr3.Item("MOSTRAR_INCLUIDOS"))
@@ -139,7 +139,7 @@ Partial Public Class frmPrincipal
         End While
 
 
-        Dim sqlNumeros As String = Constantes.Consulta.Select.ULTIMO_REPOSO_ANYADIDOXEND
+        Dim sqlNumeros As String = Constantes.Consulta.Select.NUMERO_FACTURA_INICIAL
         Dim dr4b As DataTableReader = _conexNet.ConsultaBD_DataTableReader(sqlNumeros)
 
 
@@ -151,7 +151,7 @@ Partial Public Class frmPrincipal
         End If
         dr4b.Close()
 
-        sqlNumeros = Constantes.Consulta.Select.ULTIMO_REPOSO_ANYADIDOXEND_BOLETAS
+        sqlNumeros = Constantes.Consulta.Select.NUMERO_BOLETA_INICIAL
         dr4b = _conexNet.ConsultaBD_DataTableReader(sqlNumeros)
 
 
@@ -195,9 +195,9 @@ Partial Public Class frmPrincipal
             End If
 
         End If
-        drNuevo = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.RECTIFICATIVA)
+        drNuevo = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.TICKETBAI)
         If drNuevo.Read Then
-            If drNuevo.Item(Constantes.Campos.LINEAS_CUADRAN) = Constantes.Varios.SI Then
+            If drNuevo.Item(Constantes.Campos.VALOR) = Constantes.Varios.SI Then
                 chkTicketBai.Checked = True
             Else
                 chkTicketBai.Checked = False
@@ -206,13 +206,13 @@ Partial Public Class frmPrincipal
         Else
             ' A missing row is treated as "no" and written back, so the next load finds it.
             chkTicketBai.Checked = False
-            _conexNet.GrabacionBD(Constantes.Inserciones.Insert.RECTIFICATIVA_NO)
+            _conexNet.GrabacionBD(Constantes.Inserciones.Insert.TICKETBAI_NO)
 
         End If
         drNuevo.Close()
         drNuevo = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.VERIFACTU)
         If drNuevo.Read Then
-            If drNuevo.Item(Constantes.Campos.LINEAS_CUADRAN) = Constantes.Varios.SI Then
+            If drNuevo.Item(Constantes.Campos.VALOR) = Constantes.Varios.SI Then
                 chkVeriFactu.Checked = True
             Else
                 chkVeriFactu.Checked = False
@@ -241,12 +241,12 @@ Partial Public Class frmPrincipal
 
         ' This snapshot of the loaded values is taken after CargarCheckFacturasRect, so it matches
         ' what the database held. It must stay last, after every control is filled.
-        TIMBRECONTADORTOT = chkFacturasRect.Checked
-        TIMBRECONTADORREST = chkTicketBai.Checked
+        parametroFactRect = chkFacturasRect.Checked
+        parametroTBAI = chkTicketBai.Checked
         ' The text is converted implicitly to Long. It always holds a number or "0" at this point.
-        NUMEROFACO = txtNumFacInicial.Text
-        MOSTRARINCLUYENDO = rd_incluidos.Checked
-        VERIFACTU = chkVeriFactu.Checked
+        parametroNumFac = txtNumFacInicial.Text
+        parametroIncluidos = rd_incluidos.Checked
+        parametroVeriFact = chkVeriFactu.Checked
 
         bdcerrada = False
 
@@ -260,9 +260,9 @@ Partial Public Class frmPrincipal
 
         Dim dr4 As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Antes.SAL_RECTIFICATIVA)
         If dr4.Read Then
-            If Not IsDBNull(dr4.Item(Constantes.Campos.LINEAS_CUADRAN)) Then
-                If dr4.Item(Constantes.Campos.LINEAS_CUADRAN).ToString.Length > 0 Then
-                    If dr4.Item(Constantes.Campos.LINEAS_CUADRAN).ToString = Constantes.Varios.SI Then
+            If Not IsDBNull(dr4.Item(Constantes.Campos.VALOR)) Then
+                If dr4.Item(Constantes.Campos.VALOR).ToString.Length > 0 Then
+                    If dr4.Item(Constantes.Campos.VALOR).ToString = Constantes.Varios.SI Then
                         chkFacturasRect.Checked = True
                     End If
                 End If
@@ -276,10 +276,10 @@ Partial Public Class frmPrincipal
     Function UltimoNumFactura() As Long
         UltimoNumFactura = 0
 
-        Dim dr As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.NUM_FACT_INICIAL)
+        Dim dr As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.ULTIMO_NUM_FACTURA)
 
         If dr.Read Then
-            UltimoNumFactura = IIf(IsDBNull(dr.Item(Constantes.Campos.NUM_FAC_INICIAL)), Constantes.Varios.NUMERO_CERO, dr.Item(Constantes.Campos.NUM_FAC_INICIAL))
+            UltimoNumFactura = IIf(IsDBNull(dr.Item(Constantes.Campos.ULTIMO_NUMERO)), Constantes.Varios.NUMERO_CERO, dr.Item(Constantes.Campos.ULTIMO_NUMERO))
         End If
     End Function
 
@@ -287,10 +287,10 @@ Partial Public Class frmPrincipal
         UltimoNumBoleta = 0
 
 
-        Dim dr As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.NUM_FACT_INICIAL_BOLETAS)
+        Dim dr As DataTableReader = _conexNet.ConsultaBD_DataTableReader(Constantes.Consulta.Select.ULTIMO_NUM_BOLETA)
 
         If dr.Read Then
-            UltimoNumBoleta = IIf(IsDBNull(dr.Item(Constantes.Campos.NUM_FAC_INICIAL)), Constantes.Varios.NUMERO_CERO, dr.Item(Constantes.Campos.NUM_FAC_INICIAL))
+            UltimoNumBoleta = IIf(IsDBNull(dr.Item(Constantes.Campos.ULTIMO_NUMERO)), Constantes.Varios.NUMERO_CERO, dr.Item(Constantes.Campos.ULTIMO_NUMERO))
         End If
     End Function
     ''' <summary>

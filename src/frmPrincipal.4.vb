@@ -140,12 +140,12 @@ Partial Public Class frmPrincipal
             MsgBox("Recuerde que para que el envio del TicketBai sea efectivo, debe de tener bien configurado su entorno, instalado y configurado  AutoFirma. Consulte el manual del programa e instalacion de TicketBai", MsgBoxStyle.Information, "Parametros TicketBai")
             ' An incident is logged only when the saved state differs from the loaded one. Code
             ' 70 is used when the option is on and 71 when it is off.
-            If TIMBRECONTADORREST <> chkTicketBai.Checked Then
+            If parametroTBAI <> chkTicketBai.Checked Then
                 GenerarIncidencia("Parametros TicketBai ", "", "", "", 70, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         Else
             GrabacionBD("AutoFirma TicketBai,   " & IIf(chkTicketBai.Checked = True, "SI", "NO") & ",   " & 0)
-            If TIMBRECONTADORREST <> chkTicketBai.Checked Then
+            If parametroTBAI <> chkTicketBai.Checked Then
                 GenerarIncidencia("Parametros TicketBai ", "", "", "", 71, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         End If
@@ -155,12 +155,12 @@ Partial Public Class frmPrincipal
             GrabacionBD("AutoFirma VeriFactu,   " & IIf(chkVeriFactu.Checked = True, "SI", "NO") & ",   " & 1)
             MsgBox("Recuerde que para que el envio del VeriFactu sea efectivo, debe de tener bien configurado su entorno, instalado y configurado  AutoFirma. Consulte el manual del programa e instalacion de VeriFactu", MsgBoxStyle.Information, "Parametros VeriFactu")
             ' This uses the same rule as TicketBai, with code 120 when on and 121 when off.
-            If VERIFACTU <> chkVeriFactu.Checked Then
+            If parametroVeriFact <> chkVeriFactu.Checked Then
                 GenerarIncidencia("Parametros Veri Factu ", "", "", "", 120, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         Else
             GrabacionBD("AutoFirma VeriFactu,   " & IIf(chkVeriFactu.Checked = True, "SI", "NO") & ",   " & 0)
-            If VERIFACTU <> chkVeriFactu.Checked Then
+            If parametroVeriFact <> chkVeriFactu.Checked Then
                 GenerarIncidencia("Parametros Veri Factu ", "", "", "", 121, usuario, "Cambio de Parámetro: " & DateTime.Now.ToString())
             End If
         End If
