@@ -10,26 +10,26 @@ Public Class frmAvisoQuitarTB
     Dim _Hd As Double
     Dim _Path As String
     Dim _ProcedDisco As String
-    Dim _Reg As String
+    Dim _idioma As String
     Dim _miIdioma As UtilidadesNet.IdiomasNet
-    Dim _mLineaVentanas As UtilidadesNet.ColorearNet
+    Dim _colorear As UtilidadesNet.ColorearNet
 
     Public Sub New(conexion As OleDb.OleDbConnection, disco As String, proc As String, tamaño As UtilidadesNet.RedimensionarNet, idiomaTrad As String, posicion As Point, tamañofORM As Size)
         _ConexionAuxiliar = conexion
         _Disco = disco
         _Proc = proc
         _ProcedDisco = _Disco & _Proc
-        _Reg = idiomaTrad
+        _idioma = idiomaTrad
         _tamaño = tamaño
         ' Must be assigned before lanzarPrincipal, which colours the form with it.
-        _mLineaVentanas = New UtilidadesNet.ColorearNet(_ConexionAuxiliar, _Disco, _Proc, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType.ToString)
+        _colorear = New UtilidadesNet.ColorearNet(_ConexionAuxiliar, _Disco, _Proc, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType.ToString)
         lanzarPrincipal(tamañofORM, posicion)
         TraducirForms()
     End Sub
 
     Private Sub TraducirForms()
         ' The designer texts are in Spanish, so translation is skipped for Español.
-        If _Reg <> "Español" Then
+        If _idioma <> "Español" Then
             _miIdioma = New UtilidadesNet.IdiomasNet
             _miIdioma.TraducirFormulario(_ConexionAuxiliar, Me)
         End If
@@ -38,7 +38,7 @@ Public Class frmAvisoQuitarTB
     Public Sub lanzarPrincipal(tamaño As Size, posicion As Point)
 
         InitializeComponent()
-        _mLineaVentanas.ColorearFormulario(Me)
+        _colorear.ColorearFormulario(Me)
 
         ' Scales from the designer size to the size the caller passed.
         _tamaño.CambiarTamaño(Me, Me.Width, Me.Height, tamaño.Width, tamaño.Height, False)
@@ -52,6 +52,6 @@ Public Class frmAvisoQuitarTB
     Private Sub frmAvisoQuitarTB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Panel1 sits at 1,1 and is 643x382 in a 645x384 client area, so this colour shows as a
         ' 1-pixel frame.
-        Me.BackColor = _mLineaVentanas.ObtenerColor_Barras
+        Me.BackColor = _colorear.ObtenerColor_Barras
     End Sub
 End Class

@@ -5,13 +5,13 @@ Public Class frmAvisoTicketBai
     Dim objColorear As UtilidadesNet.ColorearNet
     Dim cadenaConexion As OleDbConnection
     Dim cadenaConexionColorear As OleDbConnection
-    Dim Resultadelocaclization As UtilidadesNet.RedimensionarNet
+    Dim objRedimensionar As UtilidadesNet.RedimensionarNet
     Dim discoConfig As String
     Dim procesoConfig As String
     Dim altoFicha As Double
     Dim anchoFicha As Double
     Dim constantegemelascolor As String
-    Dim cadenadeconexioncoon As String
+    Dim rutaConexion As String
     Dim idiomatraduccion As String
     Dim objIdiomas As UtilidadesNet.IdiomasNet
 
@@ -26,14 +26,14 @@ Public Class frmAvisoTicketBai
         discoConfig = disco
         procesoConfig = proc
 
-        cadenadeconexioncoon = discoConfig & procesoConfig
+        rutaConexion = discoConfig & procesoConfig
 
         idiomatraduccion = idiomaTrad
 
-        Resultadelocaclization = tamaño
+        objRedimensionar = tamaño
         objColorear = New UtilidadesNet.ColorearNet(cadenaConexion, discoConfig, procesoConfig, [Assembly].GetExecutingAssembly.GetName.Name & ".vb " & Me.GetType.ToString)
 
-        ' Runs InitializeComponent, so objColorear and Resultadelocaclization must be set before
+        ' Runs InitializeComponent, so objColorear and objRedimensionar must be set before
         ' this call. Translation must come after it, because it needs the controls to exist.
         lanzarPrincipal(tamañofORM, posicion)
         traducirForm()
@@ -57,7 +57,7 @@ Public Class frmAvisoTicketBai
 
         ' Width and Height are still the designer size here, 645 x 384 with no border, so scaling
         ' goes from that to the given size.
-        Resultadelocaclization.CambiarTamaño(Me, Me.Width, Me.Height, tamaño.Width, tamaño.Height, False)
+        objRedimensionar.CambiarTamaño(Me, Me.Width, Me.Height, tamaño.Width, tamaño.Height, False)
     End Sub
 
 

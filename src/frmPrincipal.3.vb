@@ -304,8 +304,8 @@ Partial Public Class frmPrincipal
         bt_salir.Visible = False
 
 
-        ' Enter (13) or Tab (9) moves on to the tax ID box.
-        If Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9 Then
+        ' Enter or Tab moves on to the tax ID box.
+        If Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab Then
             txt_nif.Focus()
             ' colorcajatexto runs before txt_nif gets the focus colour, so that colour is the last
             ' one applied.
@@ -320,14 +320,13 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub bt_aceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_aceptar.Click
-        GrabarFoto()
+        GrabarDatosEmpresa()
     End Sub
 
     ''' <summary>
     ''' Always returns True, boxed as Object.
     ''' </summary>
     Private Function DevolverVerdadero() As Object
-        Dim resultado As Boolean = True
-        Return resultado
+        Return True
     End Function
 End Class

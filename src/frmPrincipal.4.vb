@@ -13,7 +13,7 @@ Partial Public Class frmPrincipal
     ''' numbers, then the TicketBai, VeriFactu and corrective-invoice settings. It ends by
     ''' putting the buttons back in view mode.
     ''' </summary>
-    Private Sub GrabarFoto()
+    Private Sub GrabarDatosEmpresa()
 
         Dim Consulta As String = ""
         Dim ConsultaFac As String = ""
@@ -222,7 +222,7 @@ Partial Public Class frmPrincipal
             Dim strNombreArchivo As String = dlg.FileName
             If strNombreArchivo.Length > 0 Then
                 If validacion_foto(strNombreArchivo) Then
-                    ' Tag keeps the source path, and a non-empty Tag is what makes GrabarFoto
+                    ' Tag keeps the source path, and a non-empty Tag is what makes GrabarDatosEmpresa
                     ' copy the file.
                     sender.Tag = strNombreArchivo
                     sender.Load(strNombreArchivo)

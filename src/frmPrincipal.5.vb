@@ -82,9 +82,9 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        ' Enter (13) or Tab (9) moves to the next field. The order is nif, direccion, poblacion,
+        ' Enter or Tab moves to the next field. The order is nif, direccion, poblacion,
         ' provincia, pais, cp, telefono, mail, web, NumFacInicial, and then back to nombre.
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_direccion.Focus()
             colorcajatexto()
             txt_direccion.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -96,7 +96,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_poblacion.Focus()
             colorcajatexto()
             txt_poblacion.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -108,7 +108,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_provincia.Focus()
             colorcajatexto()
             txt_provincia.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -121,7 +121,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_pais.Focus()
             colorcajatexto()
             txt_pais.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -133,7 +133,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_cp.Focus()
             colorcajatexto()
             txt_cp.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -145,7 +145,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_telefono.Focus()
             colorcajatexto()
             txt_telefono.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -157,7 +157,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_mail.Focus()
             colorcajatexto()
             txt_mail.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -169,7 +169,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_web.Focus()
             colorcajatexto()
             txt_web.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -181,7 +181,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txtNumFacInicial.Focus()
             colorcajatexto()
             txtNumFacInicial.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -193,7 +193,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Visible = True
         bt_eliminardatosprueba.Visible = False
         bt_salir.Visible = False
-        If (Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9) Then
+        If (Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab) Then
             txt_nombre.Focus()
             colorcajatexto()
             txt_nombre.BackColor = _Cambiar_Color.ObtenerColor_Foco
@@ -250,7 +250,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     Public Sub EscribirTeclado(tecla As Object)
-        Dim tecla2 As Integer
+        Dim codigoTecla As Integer
 
         ' txtDatos is only set by Seleccionarcontenido, so on-screen keys do nothing until one of
         ' the boxes has had focus.
@@ -266,24 +266,24 @@ Partial Public Class frmPrincipal
         ' Input is always added at or removed from the end of the text, wherever the caret was.
         txtDatos.SelectionStart = txtDatos.Text.Length
 
-        Dim macro As Button = tecla
+        Dim boton As Button = tecla
 
-        ' A Tag longer than one character names a special key. RETROCESO maps to 8, which equals
-        ' Keys.Back, and BARRA maps to 32, a space.
-        If macro.Tag.Length > 1 Then
-            If macro.Tag = "RETROCESO" Then tecla2 = 8
-            If macro.Tag = "BARRA" Then tecla2 = 32
+        ' A Tag longer than one character names a special key: RETROCESO is Keys.Back and BARRA is
+        ' Keys.Space, a space.
+        If boton.Tag.Length > 1 Then
+            If boton.Tag = "RETROCESO" Then codigoTecla = Keys.Back
+            If boton.Tag = "BARRA" Then codigoTecla = Keys.Space
         Else
-            Dim letra As Char = macro.Tag
+            Dim letra As Char = boton.Tag
             ' The postal code and telephone boxes pass the key through textoSoloNumeros, so a
             ' letter gives no character there.
             Select Case txtDatos.Name
                 Case "txt_cp", "txt_telefono"
-                    letra = comprobaciones.textoSoloNumeros(macro.Tag)
+                    letra = comprobaciones.textoSoloNumeros(boton.Tag)
                 Case Else
 
             End Select
-            tecla2 = Asc(letra)
+            codigoTecla = Asc(letra)
         End If
         ' Errors raised while editing the text are ignored here, and error handling goes back to
         ' normal at On Error GoTo 0.
@@ -292,11 +292,11 @@ Partial Public Class frmPrincipal
         If Not txtDatos.ReadOnly Then
             ' Backspace on empty text changes nothing, and an Enter code or no character is never
             ' written into the box.
-            If tecla2 = Keys.Back And Len(txtDatos.Text) > 0 Then
+            If codigoTecla = Keys.Back And Len(txtDatos.Text) > 0 Then
                 txtDatos.Text = txtDatos.Text.Substring(0, Len(txtDatos.Text) - 1)
             Else
-                If tecla2 <> Keys.Back And tecla2 <> Keys.Enter And tecla2 <> 0 Then
-                    txtDatos.Text = txtDatos.Text & Chr(tecla2)
+                If codigoTecla <> Keys.Back And codigoTecla <> Keys.Enter And codigoTecla <> 0 Then
+                    txtDatos.Text = txtDatos.Text & Chr(codigoTecla)
                 End If
             End If
         End If

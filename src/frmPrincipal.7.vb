@@ -58,7 +58,7 @@ Partial Public Class frmPrincipal
                 Dim ubicacion As New Point(0, 0)
                 Dim tamaño As New Size(645, 382)
                 Dim frm As New FacturacionElectronicaPV.frmActivarTB(_conexNet._conexion, _disco, _procesador, "0", ubicacion, tamaño)
-                Dim resultado = frm.ShowDialog()
+                frm.ShowDialog()
                 ' The ShowDialog result is ignored. The box stays ticked only if the dialog set
                 ' ActivarTicketbai, so closing it any other way undoes the tick.
                 If Not frm.ActivarTicketbai Then
@@ -70,7 +70,7 @@ Partial Public Class frmPrincipal
                 Dim ubicacion As New Point(0, 0)
                 Dim tamaño As New Size(645, 384)
                 Dim frmAviso As New frmAvisoQuitarTB(_conexion, _disco, _procesador, _Redimensionar, _idioma, ubicacion, tamaño)
-                Dim resultado = frmAviso.ShowDialog()
+                frmAviso.ShowDialog()
             End If
             ' Any change made by the user puts the form in accept/cancel mode and hides exit and
             ' test-data deletion.
@@ -112,7 +112,7 @@ Partial Public Class frmPrincipal
                     Dim ubicacion As New Point(0, 0)
                     Dim tamaño As New Size(750, 550)
                     Dim frm As New FacturacionElectronicaPV.frmActivarVF(_conexNet._conexion, _disco, _procesador, "0", ubicacion, tamaño)
-                    Dim resultado = frm.ShowDialog()
+                    frm.ShowDialog()
                     If Not frm.ActivarVerifactu Then
                         cambiarCheck = True
                         chkVeriFactu.Checked = False
@@ -146,13 +146,9 @@ Partial Public Class frmPrincipal
 
         'Redimensionamos el formulario y los controles que lo
         'componen para su visualización en cualquier resolución.
-        Dim escalas1 = Me._anchoorigen
-        ' Whatever ObtenerDimensiones leaves in these two locals becomes the reference size for
+        ' Whatever ObtenerDimensiones leaves in these two fields becomes the reference size for
         ' the first scaling.
-        Dim escalasAlto1 = Me._altoorigen
-        _Redimensionar.ObtenerDimensiones(escalas1, escalasAlto1)
-        Me._altoorigen = escalasAlto1
-        Me._anchoorigen = escalas1
+        _Redimensionar.ObtenerDimensiones(Me._anchoorigen, Me._altoorigen)
 
         _Redimensionar.CambiarTamaño(Me, Me.Width, Me.Height, Me._anchoorigen, Me._altoorigen, True)
         ' After scaling, the current size becomes the new reference so later resizes are measured
@@ -218,7 +214,7 @@ Partial Public Class frmPrincipal
                 End If
             Catch ex As Exception
                 ' Errors from building or opening the connection reach this message.
-                Dim res = MessageBox.Show("Ruta de la base de datos seleccionada incorrecta " & ex.Message)
+                MessageBox.Show("Ruta de la base de datos seleccionada incorrecta " & ex.Message)
             End Try
         Else
 
