@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Constantes de la pantalla de datos de la empresa: consultas y valores que leen y graban
-''' frmPrincipal.3.vb y frmPrincipal.4.vb.
+''' frmPrincipal.CargaDatos.vb y frmPrincipal.Grabacion.vb.
 ''' </summary>
 Public Class Constantes
 
