@@ -265,12 +265,11 @@ Public Class FrmEliminarDatos
 
     Private Sub cmdAceptarEliminarDatosPrueba_Click(sender As Object, e As EventArgs) Handles cmdAceptarEliminarDatosPrueba.Click
 
-        Dim resp As MsgBoxResult
         ' The deletion runs here, before any message is shown, and the form closes whichever
         ' button is then pressed.
         EliminarDatos_datosprueba() 'Realiza la comprobación y eliminación en caso de ser procedente
 
-        resp = MsgBox("¡ADVERTENCIA!. Se ha procedido a eliminar todos los datos asociados a la BD de ejemplo que se le suministró al crear la empresa, por lo tanto los datos de prueba ya no existen." + vbCrLf + "Si alguna vez deseara volver a los datos originales de la empresa recuerde preservar el fichero de datos de ejemplo, guardándolo con un nombre diferente al que tenía a piori, por ejemplo copiado en un directorio diferente. De esta manera, aunque no lo necesitara, quedará disponible en el equipo si lo precisara en el futuro.," + vbCrLf + "¿Está seguro de la eliminación?", MsgBoxStyle.Information, "Creación Empresa de prueba")
+        MsgBox("¡ADVERTENCIA!. Se ha procedido a eliminar todos los datos asociados a la BD de ejemplo que se le suministró al crear la empresa, por lo tanto los datos de prueba ya no existen." + vbCrLf + "Si alguna vez deseara volver a los datos originales de la empresa recuerde preservar el fichero de datos de ejemplo, guardándolo con un nombre diferente al que tenía a piori, por ejemplo copiado en un directorio diferente. De esta manera, aunque no lo necesitara, quedará disponible en el equipo si lo precisara en el futuro.," + vbCrLf + "¿Está seguro de la eliminación?", MsgBoxStyle.Information, "Creación Empresa de prueba")
 
         Me.Close()
 

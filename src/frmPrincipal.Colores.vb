@@ -149,8 +149,7 @@ Partial Public Class frmPrincipal
 					' swatch reads is fixed by its branch, and swatches 1, 3 and 4 all read the
 					' same column.
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -162,8 +161,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 2 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -171,8 +169,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 3 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -180,8 +177,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 4 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12680)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -189,8 +185,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 5 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -198,8 +193,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 6 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -207,8 +201,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 7 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12726)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -216,8 +209,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 8 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12705)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -225,8 +217,7 @@ Partial Public Class frmPrincipal
 				End If
 				If i = 9 Then
 					strdatos = IIf(IsDBNull(datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753))), "0,0,0", datos.Item(c2116125bdef47f9f4bdc5304693b00c1(12753)))
-					Dim strvalores As String = strdatos
-					Dim separado As String() = strvalores.Split(","c)
+					Dim separado As String() = strdatos.Split(","c)
 					Dim Rojo As String = separado(0)
 					Dim Verde As String = separado(1)
 					Dim Azul As String = separado(2)
@@ -262,7 +253,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 3
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -270,7 +261,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 2
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -278,7 +269,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 4
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -294,7 +285,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 6
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -302,7 +293,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 7
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
@@ -310,7 +301,7 @@ Partial Public Class frmPrincipal
 		numeroselecionado = 8
 		Dim Parametros = c2116125bdef47f9f4bdc5304693b00c1(12776) & numeroselecionado & c2116125bdef47f9f4bdc5304693b00c1(9387)
 		Dim filtro = c2116125bdef47f9f4bdc5304693b00c1(12795) & strparametroactualizarneumatico & strmodeloactualizarneumaticocam & c2116125bdef47f9f4bdc5304693b00c1(8194)
-		Dim LOGIN = _conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
+		_conexNet.Update_BD_Local(c2116125bdef47f9f4bdc5304693b00c1(12826), Parametros, "", False, filtro, False, "", "", "", -1L)
 		coloresfondo()
 	End Sub
 
