@@ -17,19 +17,11 @@ Partial Public Class frmPrincipal
 
         Dim Consulta As String = ""
         Dim ConsultaFac As String = ""
-        Dim ConsultaBol As String = ""
-        Dim strFoto As String = ""
-
-        Dim fact_completaBoleta As Boolean
-        Dim fact_completaFactura As Boolean
 
         Dim RutaFoto As String = ""
         Dim name As String = ""
-        Dim Path As String = ""
 
         Dim Tamaño As String = "A4"
-
-        Path = Application.StartupPath & "\Obsoletos\logoentrada.bmp"
 
         'GUARDA LA FOTO SI HA HABIDO ALGUN CAMBIO
         If pic_foto.Tag <> "" Then
